@@ -1,0 +1,71 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs window code as the program does, on an STA thread, and answers the modal windows that
+''' open meanwhile, so that no test waits on a dialog.
+''' </summary>
+Friend Module Ui
+
+    Friend Sub Run(action As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim worker As New Thread(Sub()
+                                     Try
+                                         action()
+                                     Catch ex As Exception
+                                         failure = ExceptionDispatchInfo.Capture(ex)
+                                     End Try
+                                 End Sub)
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the program's main window, runs the action on it and closes it again.
+    ''' </summary>
+    Friend Sub WithMain(action As Action(Of frmMain))
+        Run(Sub()
+                Using main As New frmMain()
+                    main.Show()
+                    Application.DoEvents()
+                    Try
+                        action(main)
+                    Finally
+                        main.Close()
+                    End Try
+                End Using
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action and closes each modal window that it opens, once shown; returns what each
+    ''' one showed: its caption, then every text in it (a message box's message too).
+    ''' </summary>
+    Friend Function Answering(action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Using timer As New System.Windows.Forms.Timer() With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(form) form.Modal).ToList()
+                                           shown.Add(Describe(dialog))
+                                           dialog.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
+    Private Function Describe(window As Control) As String
+        ' Mono's message box draws its message itself and keeps it in this field.
+        Dim message = window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim texts As New List(Of String) From {window.Text, CStr(message?.GetValue(window))}
+        texts.AddRange(window.Controls.Cast(Of Control)().Select(AddressOf Describe))
+        Return String.Join(vbLf, texts.Where(Function(text) Not String.IsNullOrEmpty(text)))
+    End Function
+
+End Module
