@@ -320,10 +320,8 @@ Public Class frmMain
         Dim sPath As String = System.Reflection.Assembly.GetExecutingAssembly().CodeBase.ToString()
 
         Try
-            Dim stfile As String = Strings.Right(sPath, Len(sPath) - 8)
-            stfile = Strings.Left(stfile, Len(stfile) - 16)
-            stfile = Replace(stfile, "/", "\")
-            Process.Start(stfile & "\hlp\Win32.chm")
+            Dim stfile As String = IO.Path.GetDirectoryName(New Uri(sPath).LocalPath)
+            Process.Start(IO.Path.Combine(stfile, "hlp", "Win32.chm"))
         Catch ex As Exception
             MessageBox.Show(ex.ToString, My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
@@ -557,18 +555,14 @@ Public Class frmMain
         Dim bPath As String = Nothing
         Dim sPath As String = Nothing
         Dim sFullPath As String = Nothing
-        Dim sDbPath As String = "db\api.db"
+        Dim sDbPath As String = IO.Path.Combine("db", "api.db")
 
         Try
 
             bPath = System.Reflection.Assembly.GetExecutingAssembly().CodeBase.ToString()
-            sPath = Strings.Right(bPath, Len(bPath) - 8)
-            ' Trims 15 characters, one fewer than the help button, so the trailing slash stays and
-            ' "db\api.db" can be appended directly. Both counts break if the executable is
-            ' renamed.
-            sPath = Strings.Left(sPath, Len(sPath) - 15)
-            sPath = Replace(sPath, "/", "\")
-            sFullPath = sPath & sDbPath
+            ' The exe's folder, read from the CodeBase URI, on Windows as on Mono.
+            sPath = IO.Path.GetDirectoryName(New Uri(bPath).LocalPath)
+            sFullPath = IO.Path.Combine(sPath, sDbPath)
 
             Return sFullPath
 
