@@ -684,8 +684,10 @@ Public Class frmMain
                     rtHidden.Text = rtHidden.Text & st
                 End If
 
+            End If
+
                 'VBA7
-            ElseIf lIntVA7.Count > 0 Then
+            If lIntVA7.Count > 0 Then
 
                 st = vbNewLine & "#If VBA7 Then"
 
@@ -731,8 +733,10 @@ Public Class frmMain
                     rtHidden.Text = rtHidden.Text & st
                 End If
 
+            End If
+
                 'VBA7
-            ElseIf lIntVA7.Count > 0 Then
+            If lIntVA7.Count > 0 Then
 
                 st = vbNewLine & "#If VBA7 Then"
 
@@ -748,11 +752,16 @@ Public Class frmMain
                     rtHidden.Text = rtHidden.Text & st
                 End If
 
-                'No Condition
-            ElseIf lIntNoCond.Count > 0 Then
+            End If
+
+        End If
+
+        'No Condition, written whether or not a row has Else
+        If lIntNoCond.Count > 0 Then
 
                 ' Rows without a condition are written unindented, one per line, with no #If
                 ' wrapper.
+                st = String.Empty
                 For Each iRow As Integer In lIntNoCond
                     st = String.Format("{0}{1}{2} {3}", st, vbNewLine, DGView.Rows(iRow).Cells(5).Value, DGView.Rows(iRow).Cells(1).Value)
                 Next
@@ -762,8 +771,6 @@ Public Class frmMain
                 Else
                     rtHidden.Text = rtHidden.Text & st
                 End If
-
-            End If
 
         End If
 
