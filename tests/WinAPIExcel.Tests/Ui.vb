@@ -35,7 +35,7 @@ Friend Module Ui
                     Try
                         action(main)
                     Finally
-                        main.Close()
+                        If Not main.IsDisposed Then main.Close()
                     End Try
                 End Using
             End Sub)
@@ -58,6 +58,11 @@ Friend Module Ui
             action()
         End Using
         Return shown
+    End Function
+
+    ''' <summary>The ribbon's button for the item with this caption.</summary>
+    Friend Function RibbonButton(ribbon As Control, caption As String) As Button
+        Return ribbon.Controls.OfType(Of Button)().Single(Function(button) button.Text = caption)
     End Function
 
     Private Function Describe(window As Control) As String
