@@ -184,7 +184,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            If Properties Is Nothing OrElse Controls.Count = 0 Then Return
+            If Controls.Count = 0 Then Return
             Dim columns = Math.Max(1, Properties.Columns)
             Dim rows = (Controls.Count + columns - 1) \ columns
             For index = 0 To Controls.Count - 1
