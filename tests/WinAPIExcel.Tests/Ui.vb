@@ -19,8 +19,10 @@ Friend Module Ui
                                      End Try
                                  End Sub)
         worker.SetApartmentState(ApartmentState.STA)
+        worker.IsBackground = True
         worker.Start()
-        worker.Join()
+        ' A window left waiting on input fails the test instead of holding up the run.
+        If Not worker.Join(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("A window is still waiting on input.")
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
