@@ -12,7 +12,7 @@ Public Class MainWindowTests
     End Function
 
     Private Shared Sub AddApi(main As frmMain, name As String)
-        main.lbAPIViewer.SelectedIndex = main.lbAPIViewer.FindStringExact(name)
+        SelectApi(main, name)
         main.sbAdd.PerformClick()
     End Sub
 
@@ -59,12 +59,12 @@ Public Class MainWindowTests
     Public Sub Select_ShowsTheCodeOfThePlatformsTable()
         WithMain(Sub(main)
                      Choose(main, "x64", "Declarations", "Subs")
-                     main.lbAPIViewer.SelectedIndex = main.lbAPIViewer.FindStringExact("CopyMemory")
+                     SelectApi(main, "CopyMemory")
                      Assert.Equal("CopyMemory", mGeneral.stselectedAPI)
                      Assert.Equal("Declare PtrSafe Sub CopyMemory Lib ""kernel32"" Alias ""RtlMoveMemory"" (Destination As Any, Source As Any, ByVal Length As LongPtr)", main.rtPreview.Text)
                      main.cbPlatform.SelectedItem = "x86"
                      Assert.Equal(String.Empty, main.rtPreview.Text)
-                     main.lbAPIViewer.SelectedIndex = main.lbAPIViewer.FindStringExact("CopyMemory")
+                     SelectApi(main, "CopyMemory")
                      Assert.EndsWith("ByVal Length As Long)", main.rtPreview.Text)
                  End Sub)
     End Sub
@@ -73,7 +73,7 @@ Public Class MainWindowTests
     Public Sub Search_NarrowsTheListAndDropsTheSelection()
         WithMain(Sub(main)
                      Choose(main, "x86", "Constants")
-                     main.lbAPIViewer.SelectedIndex = main.lbAPIViewer.FindStringExact("WM_CLOSE")
+                     SelectApi(main, "WM_CLOSE")
                      main.scAPI.Text = "sw_"
                      Assert.Equal({"SW_HIDE", "SW_SHOWMAXIMIZED", "SW_SHOWNORMAL"}, Listed(main))
                      Assert.Equal(-1, main.lbAPIViewer.SelectedIndex)
@@ -119,7 +119,7 @@ Public Class MainWindowTests
     Public Sub Add_WarnsAndAddsNothingForADeclarationWithoutTypeOfProcedure()
         WithMain(Sub(main)
                      Choose(main, "x86", "Declarations", "Subs")
-                     main.lbAPIViewer.SelectedIndex = main.lbAPIViewer.FindStringExact("Sleep")
+                     SelectApi(main, "Sleep")
                      main.cbProc.Reset()
                      Dim shown = Answering(Sub() main.sbAdd.PerformClick())
                      Assert.Contains("The type of procedure must also be selected.", Assert.Single(shown))

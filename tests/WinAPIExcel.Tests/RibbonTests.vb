@@ -24,7 +24,7 @@ Public Class RibbonTests
         WithMain(Sub(main)
                      main.cbPlatform.SelectedItem = "x86"
                      main.cbType.SelectedItem = "Types"
-                     main.lbAPIViewer.SelectedIndex = main.lbAPIViewer.FindStringExact("RECT")
+                     SelectApi(main, "RECT")
                      Dim shown = Assert.Single(Answering(Sub() RibbonButton(main.RibbonControl1, "More API Info").PerformClick()))
                      Assert.StartsWith("More API Information from Google", shown)
                      Assert.Equal("RECT", mGeneral.stselectedAPI)

@@ -62,6 +62,11 @@ Friend Module Ui
         Return shown
     End Function
 
+    ''' <summary>Selects the listed API with this name, as a click on it in Available APIs does.</summary>
+    Friend Sub SelectApi(main As frmMain, name As String)
+        main.lbAPIViewer.SelectedIndex = main.lbAPIViewer.FindStringExact(name)
+    End Sub
+
     ''' <summary>The ribbon's button for the item with this caption.</summary>
     Friend Function RibbonButton(ribbon As Control, caption As String) As Button
         Return ribbon.Controls.OfType(Of Button)().Single(Function(button) button.Text = caption)
