@@ -479,11 +479,13 @@ Public Class frmMain
 
         Dim sqlite_adapter As New SQLiteDataAdapter(stSQL, sqliteConn)
         Dim db As New DataSet
-        sqlite_adapter.Fill(db)
-
-        Dim dt As DataTable = db.Tables(0)
+        Dim dt As DataTable = Nothing
 
         Try
+
+            ' A missing table (an empty database file) fails here and is shown below.
+            sqlite_adapter.Fill(db)
+            dt = db.Tables(0)
 
             ' When the query returns no rows the list box keeps its previous contents.
             If dt.Rows.Count > 0 Then
@@ -498,7 +500,7 @@ Public Class frmMain
             MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
                         MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
-            dt.Dispose()
+            If dt IsNot Nothing Then dt.Dispose()
             dt = Nothing
         End Try
 

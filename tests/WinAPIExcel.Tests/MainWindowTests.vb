@@ -39,6 +39,21 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub Browse_WithAnEmptyDatabaseFileShowsTheErrorInsteadOfFailing()
+        Dim dbFile = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(frmMain).Assembly.CodeBase).LocalPath), "db", "api.db")
+        IO.File.Move(dbFile, dbFile & ".kept")
+        Try
+            WithMain(Sub(main)
+                         Dim shown = Answering(Sub() Choose(main, "x86", "Constants"))
+                         Assert.Contains("no such table: constant32", Assert.Single(shown))
+                     End Sub)
+        Finally
+            IO.File.Delete(dbFile)
+            IO.File.Move(dbFile & ".kept", dbFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Browse_DeclarationsWaitForTheTypeOfProcedureAndFilterOnIt()
         WithMain(Sub(main)
                      Choose(main, "x86", "Declarations")
