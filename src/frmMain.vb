@@ -487,13 +487,16 @@ Public Class frmMain
             sqlite_adapter.Fill(db)
             dt = db.Tables(0)
 
-            ' When the query returns no rows the list box keeps its previous contents.
+            ' When the query returns no rows the list is emptied, so no name from the previous
+            ' table can be picked.
             If dt.Rows.Count > 0 Then
                 With lbAPIViewer
                     .DataSource = dt
                     .DisplayMember = "DisplayName"
                     .Update()
                 End With
+            Else
+                lbAPIViewer.Items.Clear()
             End If
 
         Catch ex As Exception
