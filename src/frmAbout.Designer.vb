@@ -97,6 +97,7 @@ Partial Class frmAbout
         Me.Controls.Add(Me.SimpleButtonOK)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "frmAbout"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "About WinAPI for MS Excel"
         CType(Me.HyperLinkEditWwwcalvodexse.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GroupControl, System.ComponentModel.ISupportInitialize).EndInit()
