@@ -70,7 +70,7 @@ Partial Class frmMain
         Me.rgDeclare = New DevExpress.XtraEditors.RadioGroup()
         Me.gcConditions = New DevExpress.XtraEditors.GroupControl()
         Me.ceElse = New DevExpress.XtraEditors.CheckEdit()
-        Me.ceVA7 = New DevExpress.XtraEditors.CheckEdit()
+        Me.ceVBA7 = New DevExpress.XtraEditors.CheckEdit()
         Me.ceNoConditions = New DevExpress.XtraEditors.CheckEdit()
         Me.ceWin64 = New DevExpress.XtraEditors.CheckEdit()
         Me.pAPI = New System.Windows.Forms.Panel()
@@ -112,7 +112,7 @@ Partial Class frmMain
         CType(Me.gcConditions, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gcConditions.SuspendLayout()
         CType(Me.ceElse.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ceVA7.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ceVBA7.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ceNoConditions.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ceWin64.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pAPI.SuspendLayout()
@@ -433,7 +433,7 @@ Partial Class frmMain
         'gcConditions
         '
         Me.gcConditions.Controls.Add(Me.ceElse)
-        Me.gcConditions.Controls.Add(Me.ceVA7)
+        Me.gcConditions.Controls.Add(Me.ceVBA7)
         Me.gcConditions.Controls.Add(Me.ceNoConditions)
         Me.gcConditions.Controls.Add(Me.ceWin64)
         Me.gcConditions.Location = New System.Drawing.Point(497, 17)
@@ -452,15 +452,15 @@ Partial Class frmMain
         Me.ceElse.Size = New System.Drawing.Size(44, 22)
         Me.ceElse.TabIndex = 2
         '
-        'ceVA7
+        'ceVBA7
         '
-        Me.ceVA7.Location = New System.Drawing.Point(209, 19)
-        Me.ceVA7.MenuManager = Me.RibbonControl1
-        Me.ceVA7.Name = "ceVA7"
-        Me.ceVA7.Properties.Caption = "&VBA7"
-        Me.ceVA7.Properties.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Diamond
-        Me.ceVA7.Size = New System.Drawing.Size(50, 22)
-        Me.ceVA7.TabIndex = 3
+        Me.ceVBA7.Location = New System.Drawing.Point(209, 19)
+        Me.ceVBA7.MenuManager = Me.RibbonControl1
+        Me.ceVBA7.Name = "ceVBA7"
+        Me.ceVBA7.Properties.Caption = "&VBA7"
+        Me.ceVBA7.Properties.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Diamond
+        Me.ceVBA7.Size = New System.Drawing.Size(50, 22)
+        Me.ceVBA7.TabIndex = 3
         '
         'ceNoConditions
         '
@@ -769,7 +769,7 @@ Partial Class frmMain
         CType(Me.gcConditions, System.ComponentModel.ISupportInitialize).EndInit()
         Me.gcConditions.ResumeLayout(False)
         CType(Me.ceElse.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ceVA7.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ceVBA7.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ceNoConditions.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ceWin64.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pAPI.ResumeLayout(False)
@@ -807,7 +807,7 @@ Partial Class frmMain
     Friend WithEvents GroupControlDeclareScope As DevExpress.XtraEditors.GroupControl
     Friend WithEvents rgDeclare As DevExpress.XtraEditors.RadioGroup
     Friend WithEvents gcConditions As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents ceVA7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceVBA7 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ceNoConditions As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ceWin64 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents pAPI As System.Windows.Forms.Panel

@@ -110,10 +110,10 @@ Public Class frmMain
     Private Sub ceNoConditions_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ceNoConditions.CheckedChanged
         If ceNoConditions.Checked = True Then
             ceWin64.Checked = False
-            ceVA7.Checked = False
+            ceVBA7.Checked = False
             ceElse.Checked = False
         Else
-            If ceWin64.Checked = False And ceVA7.Checked = False Then
+            If ceWin64.Checked = False And ceVBA7.Checked = False Then
                 ' Else is cleared whenever the selection falls back to No Conditions, since Else
                 ' only has a meaning inside a Win64 or VBA7 block.
                 ceNoConditions.Checked = True
@@ -125,21 +125,21 @@ Public Class frmMain
     Private Sub ceWin64_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ceWin64.CheckedChanged
         If ceWin64.Checked = True Then
             ceNoConditions.Checked = False
-            ceVA7.Checked = False
+            ceVBA7.Checked = False
         Else
-            If ceNoConditions.Checked = False And ceVA7.Checked = False Then
+            If ceNoConditions.Checked = False And ceVBA7.Checked = False Then
                 ceWin64.Checked = True
             End If
         End If
     End Sub
 
-    Private Sub ceVA7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ceVA7.CheckedChanged
-        If ceVA7.Checked = True Then
+    Private Sub ceVA7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ceVBA7.CheckedChanged
+        If ceVBA7.Checked = True Then
             ceNoConditions.Checked = False
             ceWin64.Checked = False
         Else
             If ceNoConditions.Checked = False And ceWin64.Checked = False Then
-                ceVA7.Checked = True
+                ceVBA7.Checked = True
             End If
         End If
     End Sub
@@ -263,7 +263,7 @@ Public Class frmMain
 
             Dim stDeclareScope As String = String.Empty
             Dim stCondition As String = String.Empty
-            Dim stVA7 As String = String.Empty
+            Dim stVBA7 As String = String.Empty
             Dim stElse As String = String.Empty
 
             If rgDeclare.SelectedIndex = 0 Then
@@ -282,10 +282,10 @@ Public Class frmMain
                 End If
             End If
 
-            If ceVA7.Checked Then
-                stVA7 = "VBA7"
+            If ceVBA7.Checked Then
+                stVBA7 = "VBA7"
             Else
-                stVA7 = "No"
+                stVBA7 = "No"
             End If
 
             If ceElse.Checked Then
@@ -297,7 +297,7 @@ Public Class frmMain
             ' The column order here is the contract Export_APIs reads by index; change both
             ' together.
             DGView.Rows.Add(st, stPreview, stPlatform, stType, stProc, _
-                            stDeclareScope, stCondition, stVA7, stElse)
+                            stDeclareScope, stCondition, stVBA7, stElse)
 
         End If
 
@@ -415,11 +415,11 @@ Public Class frmMain
         Else
             If ceWin64.Checked Then
                 stCondition = "Win64"
-                If ceVA7.Checked Then
+                If ceVBA7.Checked Then
                     stCondition = stCondition & " and " & "VBA7"
                 End If
             Else
-                If ceVA7.Checked Then
+                If ceVBA7.Checked Then
                     stCondition = "VBA7"
                 End If
             End If
@@ -624,7 +624,7 @@ Public Class frmMain
         rtHidden.Clear()
 
         Dim lIntWin64 As New List(Of Integer)
-        Dim lIntVA7 As New List(Of Integer)
+        Dim lIntVBA7 As New List(Of Integer)
         Dim lIntElse As New List(Of Integer)
         Dim lIntNoCond As New List(Of Integer)
 
@@ -649,7 +649,7 @@ Public Class frmMain
             End If
 
             If dgVRow.Cells(7).Value.ToString = "VBA7" Then
-                lIntVA7.Add(Counter)
+                lIntVBA7.Add(Counter)
             End If
 
             Counter = Counter + 1
@@ -692,11 +692,11 @@ Public Class frmMain
             End If
 
                 'VBA7
-            If lIntVA7.Count > 0 Then
+            If lIntVBA7.Count > 0 Then
 
                 st = vbNewLine & "#If VBA7 Then"
 
-                For Each iRow As Integer In lIntVA7
+                For Each iRow As Integer In lIntVBA7
                     If DGView.Rows(iRow).Cells(2).Value.ToString = "x64" Then
                         st = String.Format("{0}{1}{2} {3}", st, vbNewLine & vbTab, DGView.Rows(iRow).Cells(5).Value, DGView.Rows(iRow).Cells(1).Value)
                     End If
@@ -704,7 +704,7 @@ Public Class frmMain
 
                 st = String.Format("{0}{1}#Else", st, vbNewLine)
 
-                For Each iRow As Integer In lIntVA7
+                For Each iRow As Integer In lIntVBA7
                     If DGView.Rows(iRow).Cells(2).Value.ToString = "x86" Then
                         st = String.Format("{0}{1}{2} {3}", st, vbNewLine & vbTab, DGView.Rows(iRow).Cells(5).Value, DGView.Rows(iRow).Cells(1).Value)
                     End If
@@ -741,11 +741,11 @@ Public Class frmMain
             End If
 
                 'VBA7
-            If lIntVA7.Count > 0 Then
+            If lIntVBA7.Count > 0 Then
 
                 st = vbNewLine & "#If VBA7 Then"
 
-                For Each iRow As Integer In lIntVA7
+                For Each iRow As Integer In lIntVBA7
                     st = String.Format("{0}{1}{2} {3}", st, vbNewLine & vbTab, DGView.Rows(iRow).Cells(5).Value, DGView.Rows(iRow).Cells(1).Value)
                 Next
 

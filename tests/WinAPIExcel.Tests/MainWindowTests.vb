@@ -107,11 +107,11 @@ Public Class MainWindowTests
                      Assert.False(main.ceNoConditions.Checked)
                      main.ceWin64.Checked = False
                      Assert.True(main.ceWin64.Checked)
-                     main.ceVA7.Checked = True
+                     main.ceVBA7.Checked = True
                      Assert.False(main.ceWin64.Checked)
                      main.ceElse.Checked = True
                      main.ceNoConditions.Checked = True
-                     Assert.False(main.ceVA7.Checked Or main.ceElse.Checked)
+                     Assert.False(main.ceVBA7.Checked Or main.ceElse.Checked)
                      main.ceNoConditions.Checked = False
                      Assert.True(main.ceNoConditions.Checked)
                  End Sub)
@@ -163,7 +163,7 @@ Public Class MainWindowTests
         WithMain(Sub(main)
                      Choose(main, "x86", "Declarations", "Functions")
                      main.rgDeclare.SelectedIndex = 1
-                     main.ceVA7.Checked = True
+                     main.ceVBA7.Checked = True
                      AddApi(main, "FindWindow")
                      main.sbClearList.PerformClick()
                      Assert.Equal(0, main.DGView.RowCount)
@@ -214,7 +214,7 @@ Public Class MainWindowTests
                      AddApi(main, "WM_CLOSE")
                      main.ceWin64.Checked = True
                      AddApi(main, "SW_HIDE")
-                     main.ceVA7.Checked = True
+                     main.ceVBA7.Checked = True
                      AddApi(main, "SW_SHOWNORMAL")
                      Assert.Equal(String.Join(vbLf, "", "#If Win64 Then", vbTab & "Public Const SW_HIDE As Long = 0", "#End If",
                                               "#If VBA7 Then", vbTab & "Public Const SW_SHOWNORMAL As Long = 1", "#End If",
@@ -231,7 +231,7 @@ Public Class MainWindowTests
                      AddApi(main, "WM_CLOSE")
                      main.cbPlatform.SelectedItem = "x86"
                      AddApi(main, "SW_HIDE")
-                     main.ceVA7.Checked = True
+                     main.ceVBA7.Checked = True
                      AddApi(main, "SW_SHOWNORMAL")
                      main.ceNoConditions.Checked = True
                      AddApi(main, "VK_RETURN")
