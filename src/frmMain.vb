@@ -331,14 +331,14 @@ Public Class frmMain
     Private Sub Get_Selected_API()
 
         Dim stSQL As String = "SELECT FullName FROM "
-        Dim stPlatfom As String = String.Empty
+        Dim stPlatform As String = String.Empty
         Dim stType As String = String.Empty
 
         ' Anything other than "x86", including no selection, maps to the 64-bit tables.
         If cbPlatform.Text = "x86" Then
-            stPlatfom = "32"
+            stPlatform = "32"
         Else
-            stPlatfom = "64"
+            stPlatform = "64"
         End If
 
         If cbType.Text = "Constants" Then
@@ -351,7 +351,7 @@ Public Class frmMain
 
         ' The table name comes from fixed literals only, e.g. "SELECT FullName FROM declares64
         ' WHERE DisplayName = @DisplayName;". The user-picked name goes in as a parameter.
-        stSQL = String.Format("{0}{1}{2} WHERE DisplayName = @DisplayName;", stSQL, stType, stPlatfom)
+        stSQL = String.Format("{0}{1}{2} WHERE DisplayName = @DisplayName;", stSQL, stType, stPlatform)
 
         Try
 
@@ -359,16 +359,16 @@ Public Class frmMain
             objCmd.CommandText = stSQL
             objCmd.Parameters.AddWithValue("@DisplayName", stselectedAPI)
 
-            Using adapter As SQLiteDataReader = objCmd.ExecuteReader()
+            Using reader As SQLiteDataReader = objCmd.ExecuteReader()
 
                 ' If several rows share the display name, the last one read is what the preview
                 ' shows.
-                While adapter.Read
-                    rtPreview.Text = adapter.GetString(0).ToString
+                While reader.Read
+                    rtPreview.Text = reader.GetString(0).ToString
                 End While
 
-                'Cleanup adapter 
-                adapter.Close()
+                'Cleanup reader
+                reader.Close()
 
             End Using
 
