@@ -4,8 +4,8 @@ Public Class frmAbout
         Me.Close()
     End Sub
     Private Sub frmAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.lcName.Text = My.Application.Info.ProductName.ToString
-        Me.lcCopyright.Text = My.Application.Info.Copyright.ToString
+        Me.lcName.Text = My.Application.Info.ProductName
+        Me.lcCopyright.Text = My.Application.Info.Copyright
 
     End Sub
 

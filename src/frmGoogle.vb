@@ -37,7 +37,7 @@ Public Class frmGoogle
     Private Sub WebBrowser_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser.DocumentCompleted
         ' This runs after every finished load, including back and forward, so the label always
         ' shows the current page's host.
-        lbHost.Text = WebBrowser.Url.Host.ToString()
+        lbHost.Text = WebBrowser.Url.Host
     End Sub
 
 End Class

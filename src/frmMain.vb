@@ -70,12 +70,12 @@ Public Class frmMain
 
             Else
                 MessageBox.Show("Unable to start the database!", _
-                                        My.Application.Info.Title.ToString, _
+                                        My.Application.Info.Title, _
                                         MessageBoxButtons.OK, _
                                         MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title.ToString, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
@@ -157,7 +157,7 @@ Public Class frmMain
             OForm.AssignHandle(System.Diagnostics.Process.GetCurrentProcess.MainWindowHandle)
             CurrentForm.ShowDialog(OForm)
         Catch ex As Exception
-            MessageBox.Show(ex.ToString, My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(ex.ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             OForm.ReleaseHandle()
             CurrentForm.Dispose()
@@ -215,7 +215,7 @@ Public Class frmMain
             OForm.AssignHandle(System.Diagnostics.Process.GetCurrentProcess.MainWindowHandle)
             CurrentForm.ShowDialog(OForm)
         Catch ex As Exception
-            MessageBox.Show(ex.ToString, My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(ex.ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             OForm.ReleaseHandle()
             CurrentForm.Dispose()
@@ -246,7 +246,7 @@ Public Class frmMain
         ' before a declaration can be added.
         If cbType.Text = "Declarations" Then
             If cbProc.Text = "" Then
-                MessageBox.Show("The type of procedure must also be selected.", My.Application.Info.Title.ToString, _
+                MessageBox.Show("The type of procedure must also be selected.", My.Application.Info.Title, _
                        MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 cbProc.Reset()
                 Exit Sub
@@ -310,20 +310,20 @@ Public Class frmMain
             DGView.Rows.Remove(DGView.SelectedRows(0))
         Else
             If DGView.RowCount > 0 Then
-                MessageBox.Show("You must select the row, i e the left column, to remove it.", My.Application.Info.Title.ToString, _
+                MessageBox.Show("You must select the row, i e the left column, to remove it.", My.Application.Info.Title, _
                         MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         End If
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick
-        Dim sPath As String = System.Reflection.Assembly.GetExecutingAssembly().CodeBase.ToString()
+        Dim sPath As String = System.Reflection.Assembly.GetExecutingAssembly().CodeBase
 
         Try
             Dim stfile As String = IO.Path.GetDirectoryName(New Uri(sPath).LocalPath)
             Process.Start(IO.Path.Combine(stfile, "hlp", "Win32.chm"))
         Catch ex As Exception
-            MessageBox.Show(ex.ToString, My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(ex.ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub
@@ -364,7 +364,7 @@ Public Class frmMain
                 ' If several rows share the display name, the last one read is what the preview
                 ' shows.
                 While reader.Read
-                    rtPreview.Text = reader.GetString(0).ToString
+                    rtPreview.Text = reader.GetString(0)
                 End While
 
                 'Cleanup reader
@@ -373,7 +373,7 @@ Public Class frmMain
             End Using
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
             MessageBoxButtons.OK, _
             MessageBoxIcon.Exclamation)
         End Try
@@ -384,7 +384,7 @@ Public Class frmMain
         Try
             Process.Start("https://msdn.microsoft.com/en-us/library/windows/desktop/ff818516(v=vs.85).aspx")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
@@ -500,7 +500,7 @@ Public Class frmMain
             End If
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
                         MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             If dt IsNot Nothing Then dt.Dispose()
@@ -533,7 +533,7 @@ Public Class frmMain
             Return True
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
             MessageBoxButtons.OK, _
             MessageBoxIcon.Exclamation)
             Return False
@@ -548,7 +548,7 @@ Public Class frmMain
             sqliteConn = Nothing
             Return True
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
             MessageBoxButtons.OK, _
             MessageBoxIcon.Exclamation)
             Return False
@@ -564,7 +564,7 @@ Public Class frmMain
 
         Try
 
-            bPath = System.Reflection.Assembly.GetExecutingAssembly().CodeBase.ToString()
+            bPath = System.Reflection.Assembly.GetExecutingAssembly().CodeBase
             ' The exe's folder, read from the CodeBase URI, on Windows as on Mono.
             sPath = IO.Path.GetDirectoryName(New Uri(bPath).LocalPath)
             sFullPath = IO.Path.Combine(sPath, sDbPath)
@@ -572,7 +572,7 @@ Public Class frmMain
             Return sFullPath
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
             MessageBoxButtons.OK, _
             MessageBoxIcon.Exclamation)
             ' On failure the string "False" is handed back and used as the database path.
@@ -585,7 +585,7 @@ Public Class frmMain
         Try
             Process.Start("http://vbnet.mvps.org/")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
                                MessageBoxButtons.OK, _
                                MessageBoxIcon.Exclamation)
         End Try
@@ -604,7 +604,7 @@ Public Class frmMain
         Try
             Process.Start("https://msdn.microsoft.com/en-us/library/office/ee691831(v=office.14).aspx")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, My.Application.Info.Title, _
+            MessageBox.Show(ex.Message, My.Application.Info.Title, _
                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
@@ -790,14 +790,14 @@ Public Class frmMain
                     OForm.AssignHandle(System.Diagnostics.Process.GetCurrentProcess.MainWindowHandle)
                     CurrentForm.ShowDialog(OForm)
                 Catch ex As Exception
-                    MessageBox.Show(ex.ToString, My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    MessageBox.Show(ex.ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Finally
                     OForm.ReleaseHandle()
                     CurrentForm.Dispose()
                     CurrentForm = Nothing
                 End Try
             Else
-                MessageBox.Show("No item(s) selected!", My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("No item(s) selected!", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
         End If
@@ -806,12 +806,12 @@ Public Class frmMain
             If DGView.RowCount > 0 Then
                 Clipboard.Clear()
                 Clipboard.SetText(rtHidden.Text)
-                MessageBox.Show("Code has been copied to the clipboard.", My.Application.Info.Title.ToString, _
+                MessageBox.Show("Code has been copied to the clipboard.", My.Application.Info.Title, _
         MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' Only Export empties the list afterwards; Preview leaves it for further edits.
                 Clear_All()
             Else
-                MessageBox.Show("No item(s) selected!", My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("No item(s) selected!", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         End If
 
@@ -847,7 +847,7 @@ Public Class frmMain
         Try
             Process.Start(helpFile)
         Catch ex As Exception
-            MessageBox.Show(ex.ToString, My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(ex.ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub

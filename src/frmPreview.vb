@@ -27,7 +27,7 @@ Public Class frmPreview
             ' the form stays open.
             Clipboard.SetText(rtPrev.Text)
 
-            MessageBox.Show("Code has been copied to the clipboard.", My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("Code has been copied to the clipboard.", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             ' Reached only after a successful copy; on failure the text and form are left as they
             ' were.
@@ -35,7 +35,7 @@ Public Class frmPreview
             Me.Close()
 
         Catch ex As Exception
-            MessageBox.Show(ex.ToString, My.Application.Info.Title.ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(ex.ToString, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
 
