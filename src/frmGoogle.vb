@@ -17,8 +17,6 @@ Public Class frmGoogle
         End If
     End Sub
     Private Sub frmGoogle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim frm As New frmMain
-
         ' This title replaces the designer's placeholder text.
         Me.Text = "More API Information from Google"
 
@@ -27,9 +25,6 @@ Public Class frmGoogle
             WebBrowser.Navigate(String.Format("http://www.google.com/search?hl=en&q={0}&btnG=Google+Search", mGeneral.stselectedAPI))
         Catch ex As Exception
 
-        Finally
-            frm.Dispose()
-            frm = Nothing
         End Try
 
     End Sub

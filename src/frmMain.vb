@@ -397,7 +397,6 @@ Public Class frmMain
         Dim stCondition As String = String.Empty
         Dim stType As String = String.Empty
         Dim stSubType As String = String.Empty
-        Dim stStandard As String = String.Empty
         Dim stProc As String = String.Empty
 
         Dim stSQL As String = "SELECT ID, DisplayName FROM "
@@ -596,8 +595,7 @@ Public Class frmMain
     End Sub
 
     Private Sub sbCopy_Click(sender As Object, e As EventArgs) Handles sbCopy.Click
-        Dim stFlag As String = "Export"
-        Export_APIs(stFlag)
+        Export_APIs("Export")
     End Sub
 
     Private Sub BarButtonItem14_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem14.ItemClick
@@ -611,8 +609,7 @@ Public Class frmMain
     End Sub
 
     Private Sub sbPreview_Click(sender As Object, e As EventArgs) Handles sbPreview.Click
-        Dim stFlag As String = "Preview"
-        Export_APIs(stFlag)
+        Export_APIs("Preview")
     End Sub
 
     Friend Sub Export_APIs(ByRef stFlag As String)
