@@ -393,36 +393,11 @@ Public Class frmMain
 
         Dim stPlatform As String = cbPlatform.Text
 
-        Dim stDeclareScope As String = String.Empty
-        Dim stCondition As String = String.Empty
         Dim stType As String = String.Empty
         Dim stSubType As String = String.Empty
         Dim stProc As String = String.Empty
 
         Dim stSQL As String = "SELECT ID, DisplayName FROM "
-
-        'Declaration Scope
-        If rgDeclare.SelectedIndex = 0 Then
-            stDeclareScope = "Public"
-        Else
-            stDeclareScope = "Private"
-        End If
-
-        'Win Conditions
-        If ceNoConditions.Checked Then
-            stCondition = "No"
-        Else
-            If ceWin64.Checked Then
-                stCondition = "Win64"
-                If ceVBA7.Checked Then
-                    stCondition = stCondition & " and " & "VBA7"
-                End If
-            Else
-                If ceVBA7.Checked Then
-                    stCondition = "VBA7"
-                End If
-            End If
-        End If
 
         'Type of API
         stType = cbType.Text
